@@ -1,0 +1,38 @@
+using System;
+using System.Runtime.CompilerServices;
+using System.Runtime.InteropServices;
+
+namespace ESRI.ArcGIS.Geoprocessing
+{
+	[ComImport]
+	[Guid("38AA0DE8-A116-447A-8E5D-FF145338567A")]
+	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
+	[ClassInterface(ClassInterfaceType.None)]
+	public class EnumGPEnvironmentClass : EnumGPEnvironment, ESRI.ArcGIS.esriSystem.IArray, ESRI.ArcGIS.esriSystem.IArray2, IEnumGPEnvironment
+	{
+		public virtual extern int Count
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			get;
+		}
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		[SpecialName]
+		[return: MarshalAs(UnmanagedType.IUnknown)]
+		public virtual extern object get_Element([In] int index);
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		public virtual extern void Add([In, MarshalAs(UnmanagedType.IUnknown)] object unk);
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		public virtual extern void Insert([In] int index, [In, MarshalAs(UnmanagedType.IUnknown)] object unk);
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		public virtual extern void Remove([In] int index);
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		public virtual extern void RemoveAll();
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		public virtual extern void Replace([In] int index, [In, MarshalAs(UnmanagedType.IUnknown)] object unk);
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		[return: MarshalAs(UnmanagedType.Interface)]
+		public virtual extern ESRI.ArcGIS.Geoprocessing.IGPEnvironment Next();
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		public virtual extern void Reset();
+	}
+}

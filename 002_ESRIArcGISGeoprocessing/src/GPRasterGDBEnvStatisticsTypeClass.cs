@@ -1,0 +1,34 @@
+using System;
+using System.Runtime.CompilerServices;
+using System.Runtime.InteropServices;
+
+namespace ESRI.ArcGIS.Geoprocessing
+{
+	/// <summary>
+	/// CLSID = {35907611-034A-4CA4-A707-4F98ED961EFA}
+	/// </summary>
+	[ComImport]
+	[Guid("35907611-034A-4CA4-A707-4F98ED961EFA")]
+	[ClassInterface(ClassInterfaceType.None)]
+	[TypeLibType((short)0x2)]
+	public class GPRasterGDBEnvStatisticsTypeClass:GPRasterGDBEnvStatisticsType,IGPRasterGDBEnvStatisticsType,ESRI.ArcGIS.Geodatabase.IGPDataType,ESRI.ArcGIS.esriSystem.IClone
+	{
+		extern public virtual string Name{[MethodImpl(MethodImplOptions.InternalCall)][return: MarshalAs(UnmanagedType.BStr)]get;}
+		extern public virtual string DisplayName{[MethodImpl(MethodImplOptions.InternalCall)][return: MarshalAs(UnmanagedType.BStr)]get;}
+		extern public virtual ESRI.ArcGIS.esriSystem.UID ControlCLSID{[MethodImpl(MethodImplOptions.InternalCall)][return: MarshalAs(UnmanagedType.Interface)]get;}
+		extern public virtual ESRI.ArcGIS.esriSystem.IName FullName{[MethodImpl(MethodImplOptions.InternalCall)][return: MarshalAs(UnmanagedType.Interface)]get;}
+		extern public virtual string HelpFile{[MethodImpl(MethodImplOptions.InternalCall)][return: MarshalAs(UnmanagedType.BStr)]get;}
+		extern public virtual int HelpContext{[MethodImpl(MethodImplOptions.InternalCall)]get;}
+		extern public virtual string MetadataFile{[MethodImpl(MethodImplOptions.InternalCall)][return: MarshalAs(UnmanagedType.BStr)]get;}
+		[MethodImpl(MethodImplOptions.InternalCall)][return: MarshalAs(UnmanagedType.Interface)]extern public virtual ESRI.ArcGIS.Geodatabase.IGPValue CreateValue([In, MarshalAs(UnmanagedType.BStr)] string  text);
+		[MethodImpl(MethodImplOptions.InternalCall)][return: MarshalAs(UnmanagedType.Interface)]extern public virtual ESRI.ArcGIS.Geodatabase.IGPMessage ValidateDataType([In, MarshalAs(UnmanagedType.Interface)] ESRI.ArcGIS.Geodatabase.IGPDataType  Type);
+		[MethodImpl(MethodImplOptions.InternalCall)][return: MarshalAs(UnmanagedType.Interface)]extern public virtual ESRI.ArcGIS.Geodatabase.IGPMessage ValidateValue([In, MarshalAs(UnmanagedType.Interface)] ESRI.ArcGIS.Geodatabase.IGPValue  Value, [In, MarshalAs(UnmanagedType.Interface)] ESRI.ArcGIS.Geodatabase.IGPDomain  Domain);
+		[MethodImpl(MethodImplOptions.InternalCall)][return: MarshalAs(UnmanagedType.Interface)]extern public virtual ESRI.ArcGIS.esriSystem.IClone Clone();
+		[MethodImpl(MethodImplOptions.InternalCall)]extern public virtual void Assign([In, MarshalAs(UnmanagedType.Interface)] ESRI.ArcGIS.esriSystem.IClone  src);
+		[MethodImpl(MethodImplOptions.InternalCall)]extern public virtual bool IsEqual([In, MarshalAs(UnmanagedType.Interface)] ESRI.ArcGIS.esriSystem.IClone  other);
+		[MethodImpl(MethodImplOptions.InternalCall)]extern public virtual bool IsIdentical([In, MarshalAs(UnmanagedType.Interface)] ESRI.ArcGIS.esriSystem.IClone  other);
+	
+	
+	
+	}
+}
