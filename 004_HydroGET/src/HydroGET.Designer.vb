@@ -1,6 +1,7 @@
 Partial Class HydroGET
     Inherits System.Windows.Forms.Form
 
+    Private components As System.ComponentModel.IContainer
     Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
     Friend WithEvents Label105 As System.Windows.Forms.Label
     Friend WithEvents PictureBox19 As System.Windows.Forms.PictureBox
