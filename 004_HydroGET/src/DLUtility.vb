@@ -360,7 +360,7 @@ Public Shared Sub UnregisterFunction(ByVal sKey As String)
 
                     pFeatLayer = LayerList(.input_layer.SelectedIndex)
                     pFeatClass = pFeatLayer.FeatureClass
-                    pFeatureSelection = pMxDoc.FocusMap.Layer(.input_layer.SelectedIndex)
+                    pFeatureSelection = pFeatLayer
 
 
                     Dim lng_Field_Index_WSDL As Long

@@ -40,6 +40,7 @@ Module IO_related
 
     'populate input_layer combobox with point featureclasses only
     LayerList.Clear()
+    g_TSForm.input_layer.Items.Clear()
     pMxDocument = AppRef.Document
     pMap = pMxDocument.FocusMap
     ' Nothing as the type filter returns every layer, and True recurses into group layers, so
