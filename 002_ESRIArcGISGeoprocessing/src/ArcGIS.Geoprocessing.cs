@@ -16,9 +16,7 @@ namespace ESRI.ArcGIS.Geoprocessing
 	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
 	public class GPCompositeLayerClass : GPCompositeLayer, IGPValue,IGPCompositeLayer,IGPDescribe,IClone,IXMLSerialize,IPersistStream,IGPLayer,IDEGeoDataset
 	{
-		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-		[return: MarshalAs(UnmanagedType.Interface)]
-		public virtual extern IGPDataType get_DataType();
+		public virtual extern IGPDataType DataType { get; }
 
 		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
 		public virtual extern bool IsEmpty();
@@ -165,9 +163,7 @@ namespace ESRI.ArcGIS.Geoprocessing
 	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
 	public class GPCoordinateSystemClass : GPCoordinateSystem, ESRI.ArcGIS.Geodatabase.IGPValue, IGPCoordinateSystem,IClone,IXMLSerialize,IPersistStream
 	{
-		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-		[return: MarshalAs(UnmanagedType.Interface)]
-		public virtual extern ESRI.ArcGIS.Geodatabase.IGPDataType get_DataType();
+		public virtual extern ESRI.ArcGIS.Geodatabase.IGPDataType DataType { get; }
 
 		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
 		public virtual extern bool IsEmpty();

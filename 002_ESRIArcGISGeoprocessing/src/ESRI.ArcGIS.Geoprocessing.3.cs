@@ -108,10 +108,7 @@ namespace ESRI.ArcGIS.Geoprocessing
 	{
 		#region ESRI.ArcGIS.Geodatabase.IGPValue
 
-		[MethodImpl(MethodImplOptions.InternalCall)]
-		[return: MarshalAs(UnmanagedType.Interface)]
-		[SpecialName]
-		public virtual extern IGPDataType get_DataType();
+		public virtual extern IGPDataType DataType { get; }
 
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		public virtual extern bool IsEmpty();
@@ -285,10 +282,7 @@ namespace ESRI.ArcGIS.Geoprocessing
 	{
 		#region ESRI.ArcGIS.Geodatabase.IGPValue
 
-		[SpecialName]
-		[MethodImpl(MethodImplOptions.InternalCall)]
-		[return: MarshalAs(UnmanagedType.Interface)]
-		public virtual extern IGPDataType get_DataType();
+		public virtual extern IGPDataType DataType { get; }
 
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		public virtual extern bool IsEmpty();

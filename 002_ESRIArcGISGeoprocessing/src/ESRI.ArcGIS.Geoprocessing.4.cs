@@ -15,10 +15,7 @@ namespace ESRI.ArcGIS.Geoprocessing
         /// <summary>
         /// Returns a reference to the IGPDataType interface for this particular geoprocessing data type.
         /// </summary>
-        [MethodImpl(MethodImplOptions.InternalCall)]
-        [SpecialName]
-        [return: MarshalAs(UnmanagedType.Interface)]
-        public extern virtual ESRI.ArcGIS.Geodatabase.IGPDataType get_DataType();
+        public virtual extern ESRI.ArcGIS.Geodatabase.IGPDataType DataType { get; }
         /// <summary>
         /// Determines if the value is empty.
         /// </summary>

@@ -272,10 +272,7 @@ namespace ESRI.ArcGIS.Geoprocessing
         // Summary:
         //     Defines the IGPDataType interface that represents the system's data types processed
         //     by the geoprocessing (GP) framework.
-        [MethodImpl(MethodImplOptions.InternalCall)]
-        [return: MarshalAs(UnmanagedType.Interface)]
-        [System.Runtime.CompilerServices.SpecialName]
-        public virtual extern IGPDataType get_DataType();
+        public virtual extern IGPDataType DataType { get; }
         //
         // Summary:
         //     Indicates if the GPMultiValue is empty.

@@ -14,10 +14,7 @@ namespace ESRI.ArcGIS.Geoprocessing
 		#region GPValue implementation
 
 		//The GPType that defines the type of this Value.
-		[MethodImpl(MethodImplOptions.InternalCall)]
-		[SpecialName]
-		[return : MarshalAs(UnmanagedType.Interface)]
-		public virtual extern ESRI.ArcGIS.Geodatabase.IGPDataType get_DataType();
+		public virtual extern ESRI.ArcGIS.Geodatabase.IGPDataType DataType { get; }
 
 		//The Is Empty property indicates whether or not the value is empty.
 		[MethodImpl(MethodImplOptions.InternalCall)]

@@ -11,9 +11,7 @@ namespace ESRI.ArcGIS.Geoprocessing
 	{
 		#region "IGPValue Members"
 		
-		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-		[return: MarshalAs(UnmanagedType.Interface)]
-		public virtual extern ESRI.ArcGIS.Geodatabase.IGPDataType get_DataType();
+		public virtual extern ESRI.ArcGIS.Geodatabase.IGPDataType DataType { get; }
 		
 		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
 		public virtual extern bool IsEmpty();

@@ -39,9 +39,7 @@ namespace ESRI.ArcGIS.Geoprocessing
         public virtual extern ISpatialReference get_SpatialReference();
         [MethodImpl(MethodImplOptions.InternalCall), SpecialName]
         public virtual extern void set_SpatialReference([MarshalAs(UnmanagedType.Interface), In] ISpatialReference SpatialReference);
-        [MethodImpl(MethodImplOptions.InternalCall), SpecialName]
-        [return: MarshalAs(UnmanagedType.Interface)]
-        public virtual extern IGPDataType get_DataType();
+        public virtual extern IGPDataType DataType { get; }
         [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern bool IsEmpty();
         [MethodImpl(MethodImplOptions.InternalCall)]

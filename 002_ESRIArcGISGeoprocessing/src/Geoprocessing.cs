@@ -66,10 +66,7 @@ namespace ESRI.ArcGIS.Geoprocessing {
         [System.Runtime.CompilerServices.SpecialName()]
         public virtual extern void set_SpatialReference([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ESRI.ArcGIS.Geometry.ISpatialReference SpatialReference);
         
-        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.CompilerServices.SpecialName()]
-        [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
-        public virtual extern ESRI.ArcGIS.Geodatabase.IGPDataType get_DataType();
+        public virtual extern ESRI.ArcGIS.Geodatabase.IGPDataType DataType { get; }
         
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern bool IsEmpty();

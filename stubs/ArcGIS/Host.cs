@@ -39,12 +39,6 @@ namespace ESRI.ArcGIS.Framework
         IStatusBar StatusBar { get; }
     }
 
-    public interface IStatusBar
-    {
-        [IndexerName("Message")]
-        string this[int pane] { get; set; }
-    }
-
     public interface IMouseCursor
     {
         void SetCursor(object cursor);
@@ -99,6 +93,12 @@ namespace ESRI.ArcGIS.ArcMapUI
 namespace ESRI.ArcGIS.esriSystem
 {
     public class UID { }
+
+    public interface IStatusBar
+    {
+        [IndexerName("Message")]
+        string this[int pane] { get; set; }
+    }
 
     public interface ISet
     {
