@@ -83,7 +83,7 @@ namespace ESRI.ArcGIS.CatalogUI
 		extern void ESRI.ArcGIS.Framework.IComPropertyPage2.Cancel();
 		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
 		public extern virtual bool QueryCancel();
-		extern string ESRI.ArcGIS.Framework.IComPropertyPage.Title
+		extern string ESRI.ArcGIS.Framework.IComPropertyPage2.Title
 		{
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
 			[return: MarshalAs(UnmanagedType.BStr)]
@@ -92,7 +92,7 @@ namespace ESRI.ArcGIS.CatalogUI
 			[param: In, MarshalAs(UnmanagedType.BStr)]
 			set;
 		}
-		extern int ESRI.ArcGIS.Framework.IComPropertyPage.Priority
+		extern int ESRI.ArcGIS.Framework.IComPropertyPage2.Priority
 		{
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
 			get;
@@ -100,28 +100,28 @@ namespace ESRI.ArcGIS.CatalogUI
 			[param: In]
 			set;
 		}
-		extern int ESRI.ArcGIS.Framework.IComPropertyPage.Width
+		extern int ESRI.ArcGIS.Framework.IComPropertyPage2.Width
 		{
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
 			get;
 		}
-		extern int ESRI.ArcGIS.Framework.IComPropertyPage.Height
+		extern int ESRI.ArcGIS.Framework.IComPropertyPage2.Height
 		{
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
 			get;
 		}
-		extern ESRI.ArcGIS.Framework.IComPropertyPageSite ESRI.ArcGIS.Framework.IComPropertyPage.PageSite
+		extern ESRI.ArcGIS.Framework.IComPropertyPageSite ESRI.ArcGIS.Framework.IComPropertyPage2.PageSite
 		{
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
 			[param: In, MarshalAs(UnmanagedType.Interface)]
 			set;
 		}
-		extern bool ESRI.ArcGIS.Framework.IComPropertyPage.IsPageDirty
+		extern bool ESRI.ArcGIS.Framework.IComPropertyPage2.IsPageDirty
 		{
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
 			get;
 		}
-		extern string ESRI.ArcGIS.Framework.IComPropertyPage.HelpFile
+		extern string ESRI.ArcGIS.Framework.IComPropertyPage2.HelpFile
 		{
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
 			[return: MarshalAs(UnmanagedType.BStr)]

@@ -4,6 +4,7 @@ using System;
 using System.Runtime.InteropServices;
 using ESRI.ArcGIS.ArcMapUI;
 using ESRI.ArcGIS.Carto;
+using ESRI.ArcGIS.Catalog;
 using ESRI.ArcGIS.DataSourcesFile;
 using ESRI.ArcGIS.DataSourcesGDB;
 using ESRI.ArcGIS.DataSourcesNetCDF;
@@ -31,6 +32,26 @@ namespace ESRI.ArcGIS.Carto
     public interface IStandaloneTable { }
 }
 
+namespace ESRI.ArcGIS.Catalog
+{
+    public interface IAGSObjectCreationProperties { }
+    public interface IEnumGxObject { }
+    public interface IGxAGSConnection { }
+    public interface IGxCatalog { }
+    public interface IGxCatalogEvents { }
+    public interface IGxObject { }
+    public interface IGxObjectFilter { }
+    public interface IGxObjectFilterCollection { }
+    public interface IGxSelection { }
+    public interface IGxSelectionEvents { }
+    public interface IQuery { }
+    public enum esriFindDateOperator { }
+    public enum esriFindDateType { }
+    public enum esriFindEnvelopeOperator { }
+    public enum esriFindFieldOperator { }
+    public enum esriFindFieldType { }
+}
+
 namespace ESRI.ArcGIS.DataSourcesFile
 {
     public interface IGPLayer { }
@@ -45,8 +66,63 @@ namespace ESRI.ArcGIS.DataSourcesNetCDF
     public interface INetCDFWorkspace { }
 }
 
+namespace ESRI.ArcGIS.Display
+{
+    public interface IConnectionPoint { }
+    public interface IConnectionPointContainer { }
+    public interface IDisplayTransformation { }
+    public interface IEnumConnectionPoints { }
+    public interface IScreenDisplay { }
+    public interface ITransformEvents { }
+    public struct tagRECT { }
+}
+
+namespace ESRI.ArcGIS.Framework
+{
+    public interface IComPropertyPage
+    {
+        void Deactivate();
+        void Apply();
+        void Cancel();
+        int get_HelpContextID(int controlID);
+        int Activate();
+        bool Applies(ISet objects);
+        void SetObjects(ISet objects);
+        void Show();
+        void Hide();
+    }
+    public interface IComPropertyPage2
+    {
+        string Title { get; set; }
+        int Priority { get; set; }
+        int Width { get; }
+        int Height { get; }
+        IComPropertyPageSite PageSite { set; }
+        bool IsPageDirty { get; }
+        string HelpFile { get; }
+        int get_HelpContextID(int controlID);
+        int Activate();
+        void Deactivate();
+        bool Applies(ISet objects);
+        void SetObjects(ISet objects);
+        void Show();
+        void Hide();
+        void Apply();
+        void Cancel();
+    }
+    public interface IComPropertyPageSite { }
+    public interface IPropertyPage { }
+    public interface IPropertyPageContext { }
+    public interface IPropertyPageSite { }
+    public struct _RemotableHandle { }
+    public struct tagMSG { }
+    public struct tagPROPPAGEINFO { }
+}
+
 namespace ESRI.ArcGIS.GISClient
 {
+    public interface IAGSServerConnection { }
+    public interface IAGSServerConnectionName { }
     public interface IAGSServerObject { }
     public interface IAGSServerObject2 { }
     public interface IServerObjectDescription { }
@@ -67,16 +143,22 @@ namespace ESRI.ArcGIS.Geodatabase
     public interface IDEDatasetType { }
     public interface IDEGeoDataset { }
     public interface IDEGeoDatasetType { }
+    public interface IDENetworkDataset { }
     public interface IDETable { }
     public interface IDEWorkspace { }
     public interface IDataElement { }
     public interface IDataElementType { }
     public interface IDataset { }
+    public interface IDatasetContainer2 { }
     public interface IDatasetName { }
     public interface IEnumDatasetName { }
     public interface IEnumGPName { }
     public interface IEnumGPValue { }
     public interface IEnumTable { }
+    public interface IEvaluatedNetworkAttribute { }
+    public interface IFeatureClassName { }
+    public interface IFeatureDataset { }
+    public interface IFeatureDatasetName { }
     public interface IGPChoiceList { }
     public interface IGPCodedValueDomain { }
     public interface IGPDataType { }
@@ -92,15 +174,22 @@ namespace ESRI.ArcGIS.Geodatabase
     }
     public interface IGPVariable
     {
-        string Name{ get; set; }
+        string Name { get; set; }
     }
     public interface IGeometryDef { }
     public interface IGxFilterInfo { }
     public interface IIndexes { }
     public interface IMetadata { }
+    public interface INativeType { }
+    public interface INetworkAttribute { }
+    public interface INetworkDataset { }
+    public interface INetworkEvaluator { }
     public interface IRangeDomain { }
     public interface IRaster { }
     public interface IRasterDataset { }
+    public interface IRasterDef { }
+    public interface IRasterStorageDef { }
+    public interface IRelationshipClass { }
     public interface ISQLPrivilege { }
     public interface ITin { }
     public interface IWorkspaceDataElements { }
@@ -118,7 +207,7 @@ namespace ESRI.ArcGIS.Geodatabase
         bool IsWorkspace(string fileName);
         IPropertySet ReadConnectionPropertiesFromFile(string fileName);
         string get_WorkspaceDescription(bool plural);
-        esriWorkspaceType WorkspaceType{ get; }
+        esriWorkspaceType WorkspaceType { get; }
         bool Copy(IWorkspaceName WorkspaceName, string destinationFolder, out IWorkspaceName workspaceNameCopy);
         bool Move(IWorkspaceName WorkspaceName, string destinationFolder);
     }
@@ -128,12 +217,16 @@ namespace ESRI.ArcGIS.Geodatabase
     public enum esriFeatureType { }
     public enum esriMetadataSyncAction { }
     public enum esriWorkspaceType { }
+    public interface rstPixelType { }
 }
 
 namespace ESRI.ArcGIS.Geometry
 {
     public interface ICompositeGeoTransformation { }
     public interface IEnvelope { }
+    public interface IGeographicCoordinateSystem { }
+    public interface IProjectedCoordinateSystem { }
+    public interface IVerticalCoordinateSystem { }
 }
 
 namespace ESRI.ArcGIS.Server
@@ -152,6 +245,7 @@ namespace ESRI.ArcGIS.esriSystem
     public interface IClone { }
     public interface IDocumentVersionSupportGEN { }
     public interface IEnumBSTR { }
+    public interface IExtension { }
     public interface IFileNames { }
     public interface IJobMessages { }
     public interface IJobTracker { }
@@ -180,7 +274,7 @@ namespace ESRI.ArcGIS.esriSystem
     }
     public interface IStepProgressor
     {
-        string Message{ get; set; }
+        string Message { get; set; }
         void Show();
         void Step();
         void Hide();
