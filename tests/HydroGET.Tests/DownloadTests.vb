@@ -11,6 +11,14 @@ Public Class DownloadTests
             If(IsDBNull(r("TSValue")), "-", CStr(r("TSValue")))).ToArray()
     End Function
 
+    ' Presses OK with the one source checked.
+    Private Shared Sub Download(ByVal session As Session, ByVal source As String)
+        session.Click(Sub(s)
+                          s.Check(source)
+                          s.Press("OK_Button1")
+                      End Sub)
+    End Sub
+
     <Fact>
     Public Sub DaymetWritesEachValueAndOneTSTypeRow()
         Dim session As New Session
@@ -19,10 +27,7 @@ Public Class DownloadTests
         Dim console As TextWriter = System.Console.Out
         System.Console.SetOut(output)
         Try
-            session.Click(Sub(s)
-                              s.Check("D_maxtemp")
-                              s.Press("OK_Button1")
-                          End Sub)
+            Download(session, "D_maxtemp")
         Finally
             System.Console.SetOut(console)
         End Try
@@ -43,10 +48,7 @@ Public Class DownloadTests
     Public Sub EachSourceWritesTheValuesOfEachPoint(ByVal source As String, ByVal expected As String)
         Dim session As New Session
         session.AddLayer("SamplePoints")
-        session.Click(Sub(s)
-                          s.Check(source)
-                          s.Press("OK_Button1")
-                      End Sub)
+        Download(session, source)
         Assert.Equal(expected.Split(","c), Series(session))
     End Sub
 
@@ -55,10 +57,7 @@ Public Class DownloadTests
         Dim session As New Session
         session.Edit(Sub(data) data.Tables("SamplePoints").ExtendedProperties("SpatialReference") = "NAD_1983_UTM_Zone_14N")
         session.AddLayer("SamplePoints")
-        session.Click(Sub(s)
-                          s.Check("D_precip")
-                          s.Press("OK_Button1")
-                      End Sub)
+        Download(session, "D_precip")
         Assert.StartsWith("HydroGET currently works with point layers in geographic coordinates", session.Messages(0))
         Assert.Empty(session.Rows("TimeSeries"))
     End Sub
@@ -67,10 +66,7 @@ Public Class DownloadTests
     Public Sub UsgsBySiteCodeGivesAPlaceholderRowForASiteWithoutData()
         Dim session As New Session
         session.AddLayer("SamplePoints")
-        session.Click(Sub(s)
-                          s.Check("USGS_DailyStreamFlow")
-                          s.Press("OK_Button1")
-                      End Sub)
+        Download(session, "USGS_DailyStreamFlow")
         Assert.Equal({"101 9 1995-03-01 410", "101 9 1995-03-02 395", "101 9 2003-12-31 512", "102 9 1998-07-01 31",
                       "102 9 1998-07-02 29", "103 9 - -"}, Series(session))
         Assert.Contains("Out of 3 stations: " & vbCrLf & "Only 2 station(s) had data available", session.Messages.Single())
@@ -82,10 +78,7 @@ Public Class DownloadTests
         Dim session As New Session
         session.AddLayer("Watershed")
         session.AddLayer("SamplePoints", "HydroID = 102")
-        session.Click(Sub(s)
-                          s.Check("USGS_DailyStreamFlow")
-                          s.Press("OK_Button1")
-                      End Sub)
+        Download(session, "USGS_DailyStreamFlow")
         Assert.Equal({"102 9 1998-07-01 31", "102 9 1998-07-02 29"}, Series(session))
     End Sub
 
@@ -100,10 +93,7 @@ Public Class DownloadTests
                           s.Press("OK_Button1")
                       End Sub)
         Assert.Equal({"7 7 2000-01-01 5", "102 9 1998-07-01 31", "102 9 1998-07-02 29"}, Series(session))
-        session.Click(Sub(s)
-                          s.Check("USGS_DailyStreamFlow")
-                          s.Press("OK_Button1")
-                      End Sub)
+        Download(session, "USGS_DailyStreamFlow")
         Assert.Equal({"102 9 1998-07-01 31", "102 9 1998-07-02 29"}, Series(session))
     End Sub
 
@@ -138,10 +128,7 @@ Public Class DownloadTests
     Public Sub CustomMultiplePointsReadsEachPointsColumns()
         Dim session As New Session
         session.AddLayer("SamplePoints")
-        session.Click(Sub(s)
-                          s.Check("Custom_MultiPoint")
-                          s.Press("OK_Button1")
-                      End Sub)
+        Download(session, "Custom_MultiPoint")
         Assert.Equal({"101 9 1995-03-01 410", "101 9 1995-03-02 395", "101 9 2003-12-31 512", "102 9 1998-07-01 31",
                       "102 9 1998-07-02 29", "103 4 2000-01-01 42", "103 4 2000-01-02 42.5"}, Series(session))
         session.Click(Sub(s)
