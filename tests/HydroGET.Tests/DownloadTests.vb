@@ -74,6 +74,19 @@ Public Class DownloadTests
     End Sub
 
     <Fact>
+    Public Sub OlderTableAndColumnNamesAreWritten()
+        Dim session As New Session
+        session.Edit(Sub(data)
+                         data.Tables("TSType").TableName = "Variables"
+                         data.Tables("TimeSeries").Columns("TSTypeID").ColumnName = "VarID"
+                     End Sub)
+        session.AddLayer("SamplePoints", "HydroID = 102")
+        Download(session, "USGS_DailyStreamFlow")
+        Assert.Equal({9, 9}, session.Rows("TimeSeries").Select(Function(r) CInt(r("VarID"))).ToArray())
+        Assert.Equal("Discharge", session.Rows("Variables").Single()("Variable"))
+    End Sub
+
+    <Fact>
     Public Sub SelectionLimitsThePoints()
         Dim session As New Session
         session.AddLayer("Watershed")
