@@ -279,11 +279,13 @@ namespace ESRI.ArcGIS.Geodatabase
             }
         }
 
-        List<IRow> Select(IQueryFilter filter)
+        DataRow[] Rows(IQueryFilter filter)
         {
             string where = filter == null ? null : filter.WhereClause;
-            return Data.Select(string.IsNullOrEmpty(where) ? null : where, "OBJECTID").Select(r => (IRow)new Row(this, r)).ToList();
+            return Data.Select(string.IsNullOrEmpty(where) ? null : where, "OBJECTID");
         }
+
+        List<IRow> Select(IQueryFilter filter) { return Rows(filter).Select(r => (IRow)new Row(this, r)).ToList(); }
 
         public IFeatureCursor Search(IQueryFilter filter, bool recycling) { return new Cursor(this, Select(filter)); }
         public int FeatureCount(IQueryFilter filter) { return Select(filter).Count; }
@@ -294,9 +296,7 @@ namespace ESRI.ArcGIS.Geodatabase
 
         public void DeleteSearchedRows(IQueryFilter filter)
         {
-            string where = filter == null ? null : filter.WhereClause;
-            foreach (DataRow row in Data.Select(string.IsNullOrEmpty(where) ? null : where)) row.Delete();
-            Data.AcceptChanges();
+            foreach (DataRow row in Rows(filter)) row.Delete();
             Workspace.Save();
         }
     }

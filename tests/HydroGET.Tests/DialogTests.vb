@@ -39,10 +39,10 @@ Public Class DialogTests
     End Sub
 
     <Theory>
-    <InlineData("TextPoints", "exportpath", "", " Error: FeatureClass does not have an integer field that can serve as an identifier field.")>
-    <InlineData("SamplePoints", "exportpath", "/tmp/HydroGET.txt", " Error: .mdb file not selected.")>
-    <InlineData("SamplePoints", "exportpath", "/tmp/missing/HydroGET.mdb", " Error: .mdb file does not exist.")>
-    Public Sub OkChecksGiveTheirMessageAndWriteNothing(ByVal layer As String, ByVal box As String, ByVal text As String, ByVal message As String)
+    <InlineData("TextPoints", "", " Error: FeatureClass does not have an integer field that can serve as an identifier field.")>
+    <InlineData("SamplePoints", "/tmp/HydroGET.txt", " Error: .mdb file not selected.")>
+    <InlineData("SamplePoints", "/tmp/missing/HydroGET.mdb", " Error: .mdb file does not exist.")>
+    Public Sub OkChecksGiveTheirMessageAndWriteNothing(ByVal layer As String, ByVal path As String, ByVal message As String)
         Dim session As New Session
         session.Edit(Sub(data)
                          data.Tables("TimeSeries").Rows.Add(1, 101, 1, #1/1/2000#, 5.0)
@@ -53,7 +53,7 @@ Public Class DialogTests
         session.AddLayer(layer)
         session.Click(Sub(s)
                           s.Check("D_maxtemp")
-                          If text <> "" Then s.Control(Of Control)(box).Text = text
+                          If path <> "" Then s.Control(Of TextBox)("exportpath").Text = path
                           s.Press("OK_Button1")
                       End Sub)
         Assert.Equal({message}, session.Messages)
