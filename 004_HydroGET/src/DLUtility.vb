@@ -51,6 +51,7 @@ Public Shared Sub UnregisterFunction(ByVal sKey As String)
 #End Region
 
     Private m_app As ESRI.ArcGIS.Framework.IApplication
+    Private m_Cancelled As Boolean
     ''' <summary>
     ''' Five slots, indices 0 to 4, filled from the five custom parameter boxes and passed as the
     ''' parameter list of a single custom call.
@@ -107,6 +108,7 @@ Public Shared Sub UnregisterFunction(ByVal sKey As String)
                 m_pMouseCursor.SetCursor(2)
                 System.Windows.Forms.Application.DoEvents()  '******* MUST include this command when setting equipment busy with the timer
                 starttime = Now()
+                m_Cancelled = False
                 Dim isvalid As Boolean = False
                 If g_TSForm.ID_field.Text = "" Then
                     MsgBox(" Error: FeatureClass does not have an integer field that can serve as an identifier field.")
@@ -280,7 +282,7 @@ Public Shared Sub UnregisterFunction(ByVal sKey As String)
                 Unavailable_Stations = 0
                 Zero_Records_Stations = 0
                 Bad_Stations = 0
-                MsgBox(str_ReportString)
+                If Not m_Cancelled Then MsgBox(str_ReportString)
             End With
 
         Catch ex As Exception
@@ -298,6 +300,7 @@ Public Shared Sub UnregisterFunction(ByVal sKey As String)
     ''' pass and is shown in a message box.
     ''' </summary>
     Private Function GetData(ByVal parametercode As Long, ByVal tssource As String, ByVal parametername As String) As String
+        If m_Cancelled Then Exit Function
         Dim pMxDoc As IMxDocument = m_app.Document
 
         Dim pFeatClass As IFeatureClass
@@ -477,6 +480,7 @@ Public Shared Sub UnregisterFunction(ByVal sKey As String)
                         '-------------Check for Cancel
                         If pTrackCancel.Continue = False Then
                             MsgBox("Operation cancelled by user.")
+                            m_Cancelled = True
                             Cleanup_and_Quit()
                             Exit Function
                         End If
@@ -517,8 +521,8 @@ Public Shared Sub UnregisterFunction(ByVal sKey As String)
                             Try
                                 ' Longitude comes first and then latitude, separated by a space.
                                 ' For example, -97.5 and 30.25 give "GEOM:POINT(-97.5 30.25)". The
-                                ' numbers are converted with the current culture.
-                                lonlat(0) = "GEOM:POINT(" & lon & " " & lat & ")"
+                                ' numbers are converted with the invariant culture.
+                                lonlat(0) = "GEOM:POINT(" & lon.ToString(System.Globalization.CultureInfo.InvariantCulture) & " " & lat.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")"
                             Catch ex As Exception
                                 MsgBox("Invalid latitude and longitude coordinates. (" & ex.Message & "). Click OK to move to next feature.")
                                 pFeature = pFCursor.NextFeature
@@ -544,7 +548,7 @@ Public Shared Sub UnregisterFunction(ByVal sKey As String)
 
                             ReDim lonlat(4)
                             Try
-                                lonlat(0) = "GEOM:POINT(" & lon & " " & lat & ")"
+                                lonlat(0) = "GEOM:POINT(" & lon.ToString(System.Globalization.CultureInfo.InvariantCulture) & " " & lat.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")"
                             Catch ex As Exception
 
                             End Try
@@ -756,6 +760,7 @@ Public Shared Sub UnregisterFunction(ByVal sKey As String)
         pWaterMLTable = pWaterMLWorkspace.OpenTable("TimeSeries")
         pWaterMLCursor = pWaterMLTable.Update(Nothing, False)
         pWaterMLRow = pWaterMLCursor.NextRow
+        If Marshal.IsComObject(pWaterMLCursor) Then Marshal.ReleaseComObject(pWaterMLCursor)
         pWaterMLBuffer = pWaterMLTable.CreateRowBuffer
         'pWaterMLRowbuffer is where the value of each cell is stored...
         'first, find the index of each column so we can called it in each pWaterMLRowbuffer
@@ -791,6 +796,7 @@ Public Shared Sub UnregisterFunction(ByVal sKey As String)
         End Try
         pTSTypeCursor = pTSTypeTable.Update(Nothing, False)
         pTSTypeRow = pTSTypeCursor.NextRow
+        If Marshal.IsComObject(pTSTypeCursor) Then Marshal.ReleaseComObject(pTSTypeCursor)
         pTSTypeBuffer = pTSTypeTable.CreateRowBuffer
         tstypeIndex = pTSTypeTable.Fields.FindField("TSTypeID")
         If tstypeIndex = -1 Then tstypeIndex = pTSTypeTable.Fields.FindField("VarID")
@@ -842,7 +848,7 @@ Public Shared Sub UnregisterFunction(ByVal sKey As String)
             'check if already exists
             Try
                 query = New QueryFilter
-                query.WhereClause = "TSTypeID =" & TSTypeID
+                query.WhereClause = pTSTypeTable.Fields.Field(tstypeIndex).Name & " =" & TSTypeID
 
                 ' A TSType row is added only when this ID is not already present, so later
                 ' stations of the same type do not add it again. Any error in this block is
@@ -854,6 +860,7 @@ Public Shared Sub UnregisterFunction(ByVal sKey As String)
                     pTSTypeBuffer.Value(variableIndex) = Mid(values.timeSeries.variable.variablename.ToString, 1, 30)
                     pTSTypeBuffer.Value(unitIndex) = values.timeSeries.variable.units.value.ToString
                     pTSTypeCursor.InsertRow(pTSTypeBuffer)
+                    pTSTypeCursor.Flush()
                 End If
             Catch exc2
             End Try
@@ -881,24 +888,28 @@ Public Shared Sub UnregisterFunction(ByVal sKey As String)
                     Try
                         pWaterMLBuffer.Value(OffSetValue_index) = CDbl(value(i).offsetValue)
                     Catch
+                        pWaterMLBuffer.Value(OffSetValue_index) = System.DBNull.Value
                     End Try
                 End If
                 If OffsetUnits_index > 0 Then
                     Try
                         pWaterMLBuffer.Value(OffsetUnits_index) = CStr(value(i).offsetUnitsAbbreviation)
                     Catch
+                        pWaterMLBuffer.Value(OffsetUnits_index) = System.DBNull.Value
                     End Try
                 End If
                 If OffsetDesc_index > 0 Then
                     Try
                         pWaterMLBuffer.Value(OffsetDesc_index) = CStr(value(i).offsetDescription)
                     Catch
+                        pWaterMLBuffer.Value(OffsetDesc_index) = System.DBNull.Value
                     End Try
                 End If
                 If CensorCode_index > 0 Then
                     Try
                         pWaterMLBuffer.Value(CensorCode_index) = value(i).censorcode.ToString
                     Catch
+                        pWaterMLBuffer.Value(CensorCode_index) = System.DBNull.Value
                     End Try
                 End If
                 'the start and end TZOffset getting from the ws may be different... use the start one as the datarecord offset - truly corrected to utc in raw ws data
@@ -921,6 +932,7 @@ Public Shared Sub UnregisterFunction(ByVal sKey As String)
 
             '***** End WaterML table *****
         End If
+        pWaterMLCursor.Flush()
 
         'RELEASE CURSOR
         wsf2 = Nothing

@@ -94,6 +94,7 @@ namespace ESRI.ArcGIS.Geodatabase
     {
         IRow NextRow();
         object InsertRow(IRowBuffer buffer);
+        void Flush();
     }
 
     public interface IFeatureCursor
@@ -225,9 +226,10 @@ namespace ESRI.ArcGIS.Geodatabase
     {
         readonly Table table;
         readonly IList<IRow> rows;
+        readonly bool buffered;
         int next;
 
-        public Cursor(Table table, IList<IRow> rows) { this.table = table; this.rows = rows; }
+        public Cursor(Table table, IList<IRow> rows, bool buffered = false) { this.table = table; this.rows = rows; this.buffered = buffered; }
 
         public IRow NextRow() { return next < rows.Count ? rows[next++] : null; }
         public IFeature NextFeature() { return (IFeature)NextRow(); }
@@ -241,9 +243,12 @@ namespace ESRI.ArcGIS.Geodatabase
             int id = 1 + data.Rows.Cast<DataRow>().Select(r => Convert.ToInt32(r["OBJECTID"])).DefaultIfEmpty(0).Max();
             row["OBJECTID"] = id;
             data.Rows.Add(row);
-            table.Workspace.Save();
+            if (!buffered) Flush();
             return id;
         }
+
+        /// <summary>Writes the rows that a buffered insert cursor holds.</summary>
+        public void Flush() { table.Workspace.Save(); }
     }
 
     public class SelectionSet : ISelectionSet
@@ -291,7 +296,7 @@ namespace ESRI.ArcGIS.Geodatabase
         public int FeatureCount(IQueryFilter filter) { return Select(filter).Count; }
         public int RowCount(IQueryFilter filter) { return Select(filter).Count; }
         public ICursor Update(IQueryFilter filter, bool recycling) { return new Cursor(this, Select(filter)); }
-        public ICursor Insert(bool useBuffering) { return new Cursor(this, new List<IRow>()); }
+        public ICursor Insert(bool useBuffering) { return new Cursor(this, new List<IRow>(), useBuffering); }
         public IRowBuffer CreateRowBuffer() { return new RowBuffer(Fields); }
 
         public void DeleteSearchedRows(IQueryFilter filter)
