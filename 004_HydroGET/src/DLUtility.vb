@@ -665,7 +665,7 @@ Public Shared Sub UnregisterFunction(ByVal sKey As String)
         End Try
         ' Runs after the loop ends or an exception is caught. The cancel path returns earlier, but
         ' Cleanup_and_Quit removes the same element.
-        DeleteElementWithName("Renrorel's Very Special Point Shape", pMxDoc.ActiveView)
+        DeleteElementWithName("Marlow's Very Special Point Shape", pMxDoc.ActiveView)
     End Function
 
     ''' <summary>
@@ -956,7 +956,7 @@ Public Shared Sub UnregisterFunction(ByVal sKey As String)
         g_TSForm.ID_field.Items.Clear()
         g_TSForm.input_layer.Items.Clear()
         Dim pGC As IGraphicsContainer = pAV
-        DeleteElementWithName("Renrorel's Very Special Point Shape", pGC)
+        DeleteElementWithName("Marlow's Very Special Point Shape", pGC)
 
         pAV.Refresh()
         m_pMouseCursor = Nothing

@@ -61,7 +61,7 @@ Module Graphics
         pMarkEleme = ptElement
         pMarkEleme.Symbol = siSymbol
 
-        ' This name must equal the literal that DeleteElementWithName searches for, or the old
+        ' This name must equal the name that callers pass to DeleteElementWithName, or the old
         ' marker is never removed and markers pile up.
         pElemProps.Name = "Marlow's Very Special Point Shape"
 
@@ -93,7 +93,7 @@ Module Graphics
         Do While Not ptElement Is Nothing
 
             ' add all of the approriate elements to the selected elements list
-            If ptElement.Name = "Marlow's Very Special Point Shape" Then
+            If ptElement.Name = Name Then
                 ISelectedElements.Add(ptElement)
             End If
 
@@ -107,8 +107,8 @@ Module Graphics
         ptElement = ISelectedElements.Next()
         Do While Not ptElement Is Nothing
 
-            ' Delete any element that is a highlight shape
-            If ptElement.Name = "Marlow's Very Special Point Shape" Then
+            ' Delete any element that has the requested name
+            If ptElement.Name = Name Then
 
                 ' Delete the element by passing it into the graphics container "Delete Element" method
                 pGC.DeleteElement(ptElement)
