@@ -307,7 +307,7 @@ Module IO_related
     pFeatureWorkspace = pWorkspaceFactory.OpenFromFile(GDBName, 0)
 
     'open the table
-    Dim pTable As ITable : pTable = pFeatureWorkspace.OpenTable("TimeSeries")
+    Dim pTable As ITable : pTable = pFeatureWorkspace.OpenTable(TableName)
     'create a query filter
     Dim pQueryFilter As IQueryFilter : pQueryFilter = New QueryFilter
     pQueryFilter.WhereClause = "" 'leave this out so all features (records) are deleted
