@@ -42,6 +42,25 @@ Public Class DownloadTests
         Assert.Empty(CType(CType(session.ArcMap.Document, ESRI.ArcGIS.ArcMapUI.IMxDocument).FocusMap, Map).Elements)
     End Sub
 
+    <Fact>
+    Public Sub DaymetSendsThePointWithAPeriodUnderACommaCulture()
+        Dim session As New Session
+        session.AddLayer("SamplePoints", "HydroID = 101")
+        Dim culture As System.Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("de-DE")
+        Try
+            session.Click(Sub(s)
+                              s.Control(Of TextBox)("Startdate_box").Text = "1990-01-01"
+                              s.Control(Of TextBox)("Enddate_box").Text = "2003-12-31"
+                              s.Check("D_maxtemp")
+                              s.Press("OK_Button1")
+                          End Sub)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal({"101 1 2000-01-01 10", "101 1 2000-01-02 10.5"}, Series(session))
+    End Sub
+
     <Theory>
     <InlineData("U_totprecip", "101 8 2001-06-01 0,101 8 2001-06-02 0.2,101 8 2001-06-03 0.5,102 8 2001-06-01 1,102 8 2001-06-02 1.2,102 8 2001-06-03 1.5,103 8 2001-06-01 2,103 8 2001-06-02 2.2,103 8 2001-06-03 2.5")>
     <InlineData("USGS_GW_level", "101 10 - -,102 10 2002-05-01 12.5,102 10 2002-06-01 13.1,103 10 - -")>
@@ -79,6 +98,7 @@ Public Class DownloadTests
         session.Edit(Sub(data)
                          data.Tables("TSType").TableName = "Variables"
                          data.Tables("TimeSeries").Columns("TSTypeID").ColumnName = "VarID"
+                         data.Tables("Variables").Columns("TSTypeID").ColumnName = "VarID"
                      End Sub)
         session.AddLayer("SamplePoints", "HydroID = 102")
         Download(session, "USGS_DailyStreamFlow")

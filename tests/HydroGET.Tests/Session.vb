@@ -82,11 +82,14 @@ Public Class Session
     ''' <summary>
     ''' Presses the command's button: the user acts on the dialog, which is given with no source
     ''' checked and the export path on this session's geodatabase (the default kept in DefaultPath).
+    ''' The command runs in the caller's culture.
     ''' </summary>
     Public Sub Click(ByVal user As Action(Of Session))
         Dim failure As Exception = Nothing
+        Dim culture As System.Globalization.CultureInfo = Thread.CurrentThread.CurrentCulture
         Using done As New ManualResetEventSlim
             Work.Add(Sub()
+                         Thread.CurrentThread.CurrentCulture = culture
                          Try
                              Dim command As New DLUtility
                              command.OnCreate(ArcMap)
