@@ -310,7 +310,7 @@ namespace ESRI.ArcGIS.Geoprocessing
 
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		[DispId(34)]
-		void set_Longitude([In][MarshalAs(UnmanagedType.BStr)] string Longitude);
+		void set_Longitude([In] double Longitude);
 
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		[DispId(50)]

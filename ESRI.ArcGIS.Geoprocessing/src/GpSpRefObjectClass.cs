@@ -34,7 +34,7 @@ namespace ESRI.ArcGIS.Geoprocessing
       public virtual extern void SetMDomain([In] double MMin, [In] double MMax);
 
       [MethodImpl(MethodImplOptions.InternalCall), DispId(34)]
-      public virtual extern void set_Longitude([In, MarshalAs(UnmanagedType.BStr)] string Longitude);
+      public virtual extern void set_Longitude([In] double Longitude);
 
       [MethodImpl(MethodImplOptions.InternalCall), DispId(50)]
       public virtual extern void CreateFromFile([In, MarshalAs(UnmanagedType.BStr)] string prjFile);
